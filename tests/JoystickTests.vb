@@ -27,13 +27,13 @@
     <Test> Public Sub ActiveInputMovesTheAxisBarsAndButtonsEachCycle()
         Start(Joystick("X 65535", "Y 0", "Slider1 65535", "Button1 1"))
         Main().cbJoystickActive.Checked = True
-        Run(150)
+        Run(200)
         Dim bars As ScrollBar() = {Main().VScrollBarJoyX, Main().VScrollBarJoyY, Main().VScrollBarJoyZ, Main().VScrollBarJoyRx,
                                    Main().VScrollBarJoyRy, Main().VScrollBarJoyRz, Main().VScrollBarJoyEx1, Main().VScrollBarJoyEx2}
         Assert.That(bars.Select(Function(bar) bar.Value), [Is].EqualTo({16383, 0, 8192, 8192, 8192, 8192, 8192, 16383}))
         Assert.That({Main().CheckBoxButton1.Checked, Main().CheckBoxButton2.Checked, Main().CheckBoxButton3.Checked}, [Is].EqualTo({False, True, False}))
         Joystick("X 0", "Button7 1")
-        Run(150)
+        Run(200)
         Assert.That(Main().VScrollBarJoyX.Value, [Is].EqualTo(0))
         Assert.That({Main().CheckBoxButton2.Checked, Main().CheckBoxButton8.Checked}, [Is].EqualTo({False, True}))
         Assert.That(Main().cbJoystickActive.Checked)

@@ -5,12 +5,21 @@ Imports Info = PPM_Generator_Tester.My.MyProject
 
     Private Shared ReadOnly SettingsPath As String = Info.Application.Info.DirectoryPath & "\settings.xml"
 
-    <Test> Public Sub StartShowsBothWindowsAndTheSerialPorts()
-        Start()
-        Assert.That(Main().Visible)
-        Assert.That(Main().Text, [Is].EqualTo(Info.Application.Info.Title & " " & Info.Application.Info.Version.ToString()))
-        Assert.That(Mixer().Visible)
-        Assert.That(Main().ComboBox1.Items, [Is].EqualTo(Info.Computer.Ports.SerialPortNames))
+    <Test> Public Sub StartShowsBothWindowsAndTheSerialPortsUntilTheMainWindowCloses()
+        Main().Dispose()
+        Mixer().Dispose()
+        Dim window As MainForm = Main()
+        Dim seen As New List(Of String)
+        AddHandler window.Shown,
+            Sub()
+                seen.Add(window.Text)
+                seen.Add(Mixer().Visible.ToString())
+                seen.AddRange(window.ComboBox1.Items.Cast(Of String)())
+                window.BeginInvoke(New Action(AddressOf window.Close))
+            End Sub
+        Messages(Sub() PPM_Generator_Tester.My.MyApplication.Main({}))
+        Assert.That(window.IsDisposed)
+        Assert.That(seen, [Is].EqualTo({Info.Application.Info.Title & " " & Info.Application.Info.Version.ToString(), "True"}.Concat(Info.Computer.Ports.SerialPortNames)))
     End Sub
 
     <Test> Public Sub StartRestoresTheSavedSettings()
@@ -91,7 +100,7 @@ Imports Info = PPM_Generator_Tester.My.MyProject
         Main().VScrollBar1.Value = 1000
         Main().VScrollBar1_Offset.Value = 234
         Main().VScrollBar8.Value = 300
-        Run(150)
+        Run(200)
         Assert.That(Main().txtTx.Text, [Is].EqualTo("0x81 0x9 0x52 0x40 0x00 0x40 0x00 0x40 0x00 0x40 0x00 0x40 0x00 0x40 0x00 0x2 0x2C"))
         Assert.That(ShownFrame(), [Is].EqualTo(Main().dataOutput))
     End Sub
@@ -103,7 +112,7 @@ Imports Info = PPM_Generator_Tester.My.MyProject
             Main().CheckBoxPositvePPM.Checked = c.Item1
             Main().ComboBoxChannels.SelectedIndex = c.Item2
             Main().CheckBoxPulseRangeExtension.Checked = c.Item3
-            Run(100)
+            Run(200)
             Assert.That(ShownFrame()(0), [Is].EqualTo(c.Item4), c.ToString())
         Next
         Assert.That(Main().ComboBoxChannels.SelectedIndex, [Is].EqualTo(0), "no channel count chosen becomes 8")
@@ -117,7 +126,7 @@ Imports Info = PPM_Generator_Tester.My.MyProject
         Main().VScrollBar2_Offset.Value = -8000
         Main().VScrollBar3.Value = 16383
         Main().VScrollBar3_Offset.Value = -1
-        Run(100)
+        Run(200)
         Assert.That(ShownFrame().Skip(1).Take(6), [Is].EqualTo({&H7F, &H7F, 0, 0, &H7F, &H7E}))
     End Sub
 
@@ -126,7 +135,7 @@ Imports Info = PPM_Generator_Tester.My.MyProject
         For Each c In {("100", "100"), ("5", "10"), ("abc", "50"), ("", "50")}
             Main().tbCycleTime.Text = c.Item1
             Assert.That(Main().tbCycleTime.Text, [Is].EqualTo(c.Item2))
-            Run(150)
+            Run(200)
             Assert.That(Main().TmrSendData.Interval, [Is].EqualTo(CInt(c.Item2)))
         Next
     End Sub

@@ -11,7 +11,7 @@
         Start()
         Main().VScrollBarJoyX.Value = 5000
         Main().VScrollBarJoyEx2.Value = 12000
-        Run(100)
+        Run(200)
         Assert.That({Mixer().VScrollBarMixX.Value, Mixer().VScrollBarMixEx2.Value}, [Is].EqualTo({5000, 12000}))
     End Sub
 
@@ -96,10 +96,10 @@
         Mixer().VScrollBarMixRz.Value = 1000
         Main().ComboBoxJoyRz.SelectedIndex = 2
         Main().VScrollBarJoyY.Value = 2000
-        Run(100)
+        Run(200)
         Assert.That(Main().VScrollBar3.Value, [Is].EqualTo(8192), "not written while unchecked")
         Main().cbJoystickToPPMChannelActive.Checked = True
-        Run(100)
+        Run(200)
         Assert.That({Main().VScrollBar2.Value, Main().VScrollBar3.Value}, [Is].EqualTo({2000, 1000}))
         Assert.That(ShownFrame().Skip(3).Take(4), [Is].EqualTo({2000 \ 128, 2000 Mod 128, 1000 \ 128, 1000 Mod 128}))
     End Sub

@@ -10,7 +10,7 @@ display=()
 runner=${NUGET_PACKAGES:-$HOME/.nuget/packages}/nunit.consolerunner/3.15.2/tools/nunit3-console.exe
 cd tests/bin/Debug/net48 || exit 2
 rm -f TestResult.xml
-MONO_IOMAP=all "${display[@]}" mono "$runner" Tests.dll --inprocess --workers=0 "$@"
+MONO_IOMAP=all timeout 900 "${display[@]}" mono "$runner" Tests.dll --inprocess --workers=0 "$@"
 passed=$(grep -o -m1 '<test-run [^>]*' TestResult.xml | grep -o ' passed="[0-9]*"' | grep -o '[0-9]*')
 failed=$(grep -o -m1 '<test-run [^>]*' TestResult.xml | grep -o ' failed="[0-9]*"' | grep -o '[0-9]*')
 echo "${passed:-0} passed, ${failed:-1} failed"

@@ -81,10 +81,10 @@ Namespace Microsoft.DirectX.DirectInput
             Return New DeviceInstance(JoystickGuid, "PPM joystick stand-in reading " & file)
         End Function
 
-        Public Shared Function GetDevices(ByVal deviceClass As DeviceClass, ByVal flags As EnumDevicesFlags) As DeviceList
+        Public Shared Function GetDevices(ByVal kind As DeviceClass, ByVal flags As EnumDevicesFlags) As DeviceList
             Dim devices As New DeviceList()
             Dim file As String = JoystickFile()
-            If deviceClass = DeviceClass.GameControl AndAlso file IsNot Nothing Then devices.Add(Describe(file))
+            If kind = DeviceClass.GameControl AndAlso file IsNot Nothing Then devices.Add(Describe(file))
             Return devices
         End Function
     End Class
