@@ -47,6 +47,7 @@
 
     <Test> Public Sub OnlyACycleInWhichAByteChangedSendsTheShownFrame()
         Start()
+        Run(200)
         OpenPort(port, "9600")
         Dim before As Integer = Received().Length
         Run(200)
