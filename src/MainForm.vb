@@ -177,9 +177,9 @@ Public Class MainForm
         ' the message always says the file is missing.
         Try
             Dim Deserialize As System.Xml.Serialization.XmlSerializer = New System.Xml.Serialization.XmlSerializer(GetType(Settings))
-            Dim serialReader As New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\settings.xml")
-            s = Deserialize.Deserialize(serialReader)
-            serialReader.Close()
+            Using serialReader As New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\settings.xml")
+                s = Deserialize.Deserialize(serialReader)
+            End Using
 
             ComboBoxJoyX.SelectedIndex = s.ComboBoxJoyX_SelectedIndex
             ComboBoxJoyY.SelectedIndex = s.ComboBoxJoyY_SelectedIndex
@@ -361,7 +361,7 @@ Public Class MainForm
         VScrollBarJoyRx.Minimum = svMin
         VScrollBarJoyRy.Minimum = svMin
         VScrollBarJoyRz.Minimum = svMin
-        VScrollBarJoyEx2.Minimum = svMin
+        VScrollBarJoyEx1.Minimum = svMin
         VScrollBarJoyEx2.Minimum = svMin
 
         ' "/" yields a Double and the Integer conversion rounds half to even. (16383 - 0) / 2 =
@@ -411,7 +411,8 @@ Public Class MainForm
 
 
     ''' <summary>
-    ''' Opens every attached game controller, and _device is left holding the last one enumerated.
+    ''' Opens every attached game controller, disposing the one before, and _device is left holding
+    ''' the last one enumerated.
     ''' If none is attached, _device keeps whatever it held before, which is Nothing on the first
     ''' call.
     ''' </summary>
@@ -425,6 +426,7 @@ Public Class MainForm
         If joysticks.Count > 0 Then
             For Each joystick In joysticks
 
+                If Not _device Is Nothing Then _device.Dispose()
                 ' Non-exclusive background access lets input be read while the window lacks focus
                 ' and while other programs share the device.
                 _device = New Microsoft.DirectX.DirectInput.Device(joystick.InstanceGuid)
@@ -613,16 +615,17 @@ Public Class MainForm
         s.ComboBoxMinusE2_SelectedIndex = MixerForm.ComboBoxMinusE2.SelectedIndex
         s.ComboBoxPlusE2_SelectedIndex = MixerForm.ComboBoxPlusE2.SelectedIndex
 
-        ' Each Text is converted to Integer here, outside the save Try, so non-numeric mixer text
-        ' throws at this point.
-        s.tbMiddleX_Text = MixerForm.tbMiddleX.Text
-        s.tbMiddleY_Text = MixerForm.tbMiddleY.Text
-        s.tbMiddleZ_Text = MixerForm.tbMiddleZ.Text
-        s.tbMiddleRx_Text = MixerForm.tbMiddleRx.Text
-        s.tbMiddleRy_Text = MixerForm.tbMiddleRy.Text
-        s.tbMiddleRz_Text = MixerForm.tbMiddleRz.Text
-        s.tbMiddleE1_Text = MixerForm.tbMiddleE1.Text
-        s.tbMiddleE2_Text = MixerForm.tbMiddleE2.Text
+        ' Each Text is converted to Integer here, outside the save Try. The middle boxes have no
+        ' field check, so Val reads them: text that is not a number, an empty box included, is
+        ' saved as 0.
+        s.tbMiddleX_Text = Val(MixerForm.tbMiddleX.Text)
+        s.tbMiddleY_Text = Val(MixerForm.tbMiddleY.Text)
+        s.tbMiddleZ_Text = Val(MixerForm.tbMiddleZ.Text)
+        s.tbMiddleRx_Text = Val(MixerForm.tbMiddleRx.Text)
+        s.tbMiddleRy_Text = Val(MixerForm.tbMiddleRy.Text)
+        s.tbMiddleRz_Text = Val(MixerForm.tbMiddleRz.Text)
+        s.tbMiddleE1_Text = Val(MixerForm.tbMiddleE1.Text)
+        s.tbMiddleE2_Text = Val(MixerForm.tbMiddleE2.Text)
         s.tbSensX_Text = MixerForm.tbSensX.Text
         s.tbSensY_Text = MixerForm.tbSensY.Text
         s.tbSensZ_Text = MixerForm.tbSensZ.Text
@@ -790,7 +793,11 @@ Public Class MainForm
         If (cbJoystickActive.Checked = True) Then
             readJoystickInput()
         End If
-        MixerForm.mixerTasks()
+        Try
+            ' Text that does not convert in a mixer box stops the mixing for this tick only.
+            MixerForm.mixerTasks()
+        Catch
+        End Try
         If (cbJoystickToPPMChannelActive.Checked = True) Then
             writeMixedJoystickAxes2PPMChannel()
         End If

@@ -9,11 +9,11 @@ Partial Public Class MixerForm
 
 
     ''' <summary>
-    ''' Every close request is cancelled whatever its CloseReason, so this form instance lives on
-    ''' and keeps its control values for the next Show.
+    ''' The user's own close request is cancelled, so this form instance lives on and keeps its
+    ''' control values for the next Show. A shutdown, logoff or application exit closes it.
     ''' </summary>
     Private Sub MixerForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        e.Cancel = True ' forbid left without exittime;)
+        e.Cancel = (e.CloseReason = System.Windows.Forms.CloseReason.UserClosing) ' forbid left without exittime;)
         ' Hiding rather than disposing keeps the WithEvents fields valid for code that reads the
         ' channel settings while the window is not visible.
         Me.Hide()

@@ -60,6 +60,7 @@ Imports Info = PPM_Generator_Tester.My.MyProject
         Main().ComboBoxJoyRx.SelectedIndex = 6
         Mixer().ComboBoxTypeZ.SelectedIndex = 2
         Mixer().tbDestPosZ.Text = "750"
+        Mixer().tbMiddleX.Text = ""
         Mixer().TextBoxName1.Text = "Roll"
         Main().VScrollBar4.Value = 1000
         Main().VScrollBar4_Offset.Value = -8000
@@ -76,7 +77,7 @@ Imports Info = PPM_Generator_Tester.My.MyProject
         End Using
         Assert.That(saved.ComboBoxJoyRx_SelectedIndex, [Is].EqualTo(6))
         Assert.That(saved.ComboBoxTypeZ_SelectedIndex, [Is].EqualTo(2))
-        Assert.That(saved.tbDestPosZ_Text, [Is].EqualTo(750))
+        Assert.That({saved.tbDestPosZ_Text, saved.tbMiddleX_Text}, [Is].EqualTo({750, 0}))
         Assert.That(saved.TextBoxName1, [Is].EqualTo("Roll"))
         Assert.That({saved.VScrollBar4, saved.VScrollBar4_Offset}, [Is].EqualTo({1000, -8000}))
         Assert.That(saved.tbCycleTime, [Is].EqualTo(60))

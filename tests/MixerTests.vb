@@ -13,6 +13,11 @@
         Main().VScrollBarJoyEx2.Value = 12000
         Run(200)
         Assert.That({Mixer().VScrollBarMixX.Value, Mixer().VScrollBarMixEx2.Value}, [Is].EqualTo({5000, 12000}))
+        Mixer().ComboBoxTypeX.SelectedIndex = 1
+        Mixer().tbMiddleX.Text = ""
+        Main().VScrollBar1.Value = 1000
+        Run(200)
+        Assert.That(ShownFrame()(1), [Is].EqualTo(1000 \ 128), "a cleared Middle Pos box stops no cycle")
     End Sub
 
     <Test> Public Sub IntegratorAddsTheAxisOffsetOverSensUntilTheResetButton()
@@ -121,6 +126,9 @@
         Assert.That(Mixer(), [Is].SameAs(window))
         Assert.That(window.Visible)
         Assert.That(window.tbSensX.Text, [Is].EqualTo("33"))
+        Dim shutdown As New FormClosingEventArgs(CloseReason.WindowsShutDown, False)
+        GetType(Form).GetMethod("OnFormClosing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(window, {shutdown})
+        Assert.That(shutdown.Cancel, [Is].False, "a shutdown closes it")
     End Sub
 
     <Test> Public Sub EveryHalfSecondTheBoxesThatTheTypeUsesTurnGreen()

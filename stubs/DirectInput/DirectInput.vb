@@ -160,6 +160,7 @@ Namespace Microsoft.DirectX.DirectInput
     End Class
 
     Public Class Device
+        Implements IDisposable
         ' ObjectId: the object's type bits, and its number in the next byte.
         Private Const AbsoluteAxis As Integer = 2
         Private Const PushButton As Integer = 4
@@ -189,6 +190,11 @@ Namespace Microsoft.DirectX.DirectInput
         End Sub
 
         Public Sub SetDataFormat(ByVal format As DeviceDataFormat)
+        End Sub
+
+        ''' <summary>Releases the controller; a later read acquires it again.</summary>
+        Public Sub Dispose() Implements IDisposable.Dispose
+            acquired = False
         End Sub
 
         Public Sub Acquire()
