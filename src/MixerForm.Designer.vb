@@ -1,6 +1,4 @@
 Partial Class MixerForm
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents ComboBoxTypeX As System.Windows.Forms.ComboBox
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox

@@ -2,8 +2,6 @@ Option Strict Off
 Option Explicit On
 
 Partial Public Class MixerForm
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' The highlight state is rebuilt from scratch on every tick, so it always follows the current
     ''' ComboBoxType selections. No other state is kept between ticks.

@@ -1,13 +1,4 @@
-Imports Microsoft.DirectX
-Imports Microsoft.DirectX.DirectInput
-Imports System.IO.Ports
-Imports Microsoft.Win32
-
-
 Partial Public Class MixerForm
-    Inherits System.Windows.Forms.Form
-
-
     ''' <summary>
     ''' The user's own close request is cancelled, so this form instance lives on and keeps its
     ''' control values for the next Show. A shutdown, logoff or application exit closes it.

@@ -1,6 +1,4 @@
 Partial Public Class MixerForm
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Computes all eight mix channels from the main form's axis bars and button checkboxes and
     ''' writes them to this form's mix bars. Joystick and triggered channels add to the bar's
