@@ -157,7 +157,7 @@ Public Class MainForm
     ''' </summary>
     Dim cycleCounter As Integer
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = My.Application.Info.Title & " " & My.Application.Info.Version.ToString
 
         For i = 0 To My.Computer.Ports.SerialPortNames.Count - 1
@@ -176,9 +176,9 @@ Public Class MainForm
         ' outside a scroll bar's range. Controls already assigned keep their restored values, and
         ' the message always says the file is missing.
         Try
-            Dim Deserialize As System.Xml.Serialization.XmlSerializer = New System.Xml.Serialization.XmlSerializer(GetType(Settings))
+            Dim serializer As System.Xml.Serialization.XmlSerializer = New System.Xml.Serialization.XmlSerializer(GetType(Settings))
             Using serialReader As New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\settings.xml")
-                s = Deserialize.Deserialize(serialReader)
+                s = serializer.Deserialize(serialReader)
             End Using
 
             ComboBoxJoyX.SelectedIndex = s.ComboBoxJoyX_SelectedIndex
@@ -570,7 +570,7 @@ Public Class MainForm
     ''' <summary>
     ''' The port is closed first so it is released even if saving fails.
     ''' </summary>
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub MainForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If SerialPort1.IsOpen Then SerialPort1.Close()
 
         s.ComboBoxJoyX_SelectedIndex = ComboBoxJoyX.SelectedIndex
@@ -715,9 +715,9 @@ Public Class MainForm
         ' and the form still closes.
         Try
             Dim objStreamWriter As New System.IO.StreamWriter(My.Application.Info.DirectoryPath & "\settings.xml")
-            Dim Xml_Serial_Instance As System.Xml.Serialization.XmlSerializer
-            Xml_Serial_Instance = New System.Xml.Serialization.XmlSerializer(GetType(Settings))
-            Xml_Serial_Instance.Serialize(objStreamWriter, s)
+            Dim serializer As System.Xml.Serialization.XmlSerializer
+            serializer = New System.Xml.Serialization.XmlSerializer(GetType(Settings))
+            serializer.Serialize(objStreamWriter, s)
             objStreamWriter.Close()
         Catch ex As Exception
             MsgBox("Couldn't save autosaved settings: " & My.Application.Info.DirectoryPath & "\settings.xml")
@@ -802,16 +802,16 @@ Public Class MainForm
             writeMixedJoystickAxes2PPMChannel()
         End If
 
-        Dim channels As Integer
+        Dim header As Integer
         Dim channelCount As Integer
 
         ' Header byte: 0x80 for negative PPM, 0x81 for positive. Then 2, 4 or 6 is added for 2, 4
         ' or 12 channels, nothing for 8, and 8 more for range extension. Example: positive, 4
         ' channels, extension gives 0x81 + 4 + 8 = 0x8D.
         If CheckBoxPositvePPM.Checked Then
-            channels = &H81
+            header = &H81
         Else
-            channels = &H80
+            header = &H80
         End If
 
         'Select-Structure Channels/Single PPM
@@ -824,19 +824,19 @@ Public Class MainForm
         End If
 
         If channelCount = 2 Then
-            channels = channels + 2
+            header = header + 2
         End If
 
         If channelCount = 4 Then
-            channels = channels + 4
+            header = header + 4
         End If
 
         If channelCount = 12 Then
-            channels = channels + 6
+            header = header + 6
         End If
 
         If CheckBoxPulseRangeExtension.Checked Then
-            channels = channels + 8
+            header = header + 8
         End If
 
         ' The hex line starts from byte 0 as it is before this tick's header comparison.
@@ -881,8 +881,8 @@ Public Class MainForm
 
             ' The header comparison runs inside the channel loop but can differ only on the first
             ' pass of a tick.
-            If Not channels = dataOutput(0) Then
-                dataOutput(0) = channels
+            If Not header = dataOutput(0) Then
+                dataOutput(0) = header
                 updateRequired = True
             End If
 
@@ -907,7 +907,7 @@ Public Class MainForm
     ''' Scroll fires only on user interaction, not on programmatic Value changes. TextBox1 therefore
     ''' shows the last value dragged on any listed bar, not joystick or mixer updates.
     ''' </summary>
-    Private Sub VScrollBar8_Offset_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles VScrollBarJoyRy.Scroll, VScrollBarJoyRz.Scroll, VScrollBarJoyRx.Scroll, VScrollBarJoyZ.Scroll, VScrollBarJoyY.Scroll, VScrollBarJoyX.Scroll, VScrollBar8_Offset.Scroll, VScrollBar7_Offset.Scroll, VScrollBar6_Offset.Scroll, VScrollBar5_Offset.Scroll, VScrollBar4_Offset.Scroll, VScrollBar3_Offset.Scroll, VScrollBar2_Offset.Scroll, VScrollBar1_Offset.Scroll, VScrollBarJoyEx2.Scroll, VScrollBarJoyEx1.Scroll, VScrollBar8.Scroll, VScrollBar7.Scroll, VScrollBar6.Scroll, VScrollBar5.Scroll, VScrollBar4.Scroll, VScrollBar3.Scroll, VScrollBar2.Scroll, VScrollBar1.Scroll
+    Private Sub VScrollBars_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles VScrollBarJoyRy.Scroll, VScrollBarJoyRz.Scroll, VScrollBarJoyRx.Scroll, VScrollBarJoyZ.Scroll, VScrollBarJoyY.Scroll, VScrollBarJoyX.Scroll, VScrollBar8_Offset.Scroll, VScrollBar7_Offset.Scroll, VScrollBar6_Offset.Scroll, VScrollBar5_Offset.Scroll, VScrollBar4_Offset.Scroll, VScrollBar3_Offset.Scroll, VScrollBar2_Offset.Scroll, VScrollBar1_Offset.Scroll, VScrollBarJoyEx2.Scroll, VScrollBarJoyEx1.Scroll, VScrollBar8.Scroll, VScrollBar7.Scroll, VScrollBar6.Scroll, VScrollBar5.Scroll, VScrollBar4.Scroll, VScrollBar3.Scroll, VScrollBar2.Scroll, VScrollBar1.Scroll
         TextBox1.Text = e.NewValue
     End Sub
 

@@ -237,7 +237,7 @@ Partial Public Class MixerForm
     ''' through sender. The tbMiddle boxes are not listed, so their text is never checked here. A
     ''' new numeric box needs adding to this Handles list.
     ''' </summary>
-    Private Sub tbSensX_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles tbSensX.TextChanged, tbSensY.TextChanged, tbSensZ.TextChanged, tbSensRx.TextChanged, tbSensRy.TextChanged, tbSensRz.TextChanged, tbSensE1.TextChanged, tbSensE2.TextChanged, tbResetPosX.TextChanged, tbResetPosY.TextChanged, tbResetPosZ.TextChanged, tbResetPosRx.TextChanged, tbResetPosRy.TextChanged, tbResetPosRz.TextChanged, tbResetPosE1.TextChanged, tbResetPosE2.TextChanged, tbDestPosX.TextChanged, tbDestPosY.TextChanged, tbDestPosZ.TextChanged, tbDestPosRx.TextChanged, tbDestPosRy.TextChanged, tbDestPosRz.TextChanged, tbDestPosE1.TextChanged, tbDestPosE2.TextChanged
+    Private Sub tbSensResetPosDestPos_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles tbSensX.TextChanged, tbSensY.TextChanged, tbSensZ.TextChanged, tbSensRx.TextChanged, tbSensRy.TextChanged, tbSensRz.TextChanged, tbSensE1.TextChanged, tbSensE2.TextChanged, tbResetPosX.TextChanged, tbResetPosY.TextChanged, tbResetPosZ.TextChanged, tbResetPosRx.TextChanged, tbResetPosRy.TextChanged, tbResetPosRz.TextChanged, tbResetPosE1.TextChanged, tbResetPosE2.TextChanged, tbDestPosX.TextChanged, tbDestPosY.TextChanged, tbDestPosZ.TextChanged, tbDestPosRx.TextChanged, tbDestPosRy.TextChanged, tbDestPosRz.TextChanged, tbDestPosE1.TextChanged, tbDestPosE2.TextChanged
         Dim s As String = CType(sender, System.Windows.Forms.TextBox).Text
         Try
             ' With Option Strict Off, the string goes through Visual Basic's numeric conversion.

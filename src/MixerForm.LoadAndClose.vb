@@ -14,7 +14,7 @@ Partial Public Class MixerForm
     ''' Load runs once, on the first Show; later Shows after a Hide do not run it, so these defaults
     ''' never overwrite choices the user has made.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MixerForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Each of the eight channels gets the same four defaults; a new channel needs its own
         ' block here. Type and Reset need at least one item for index 0.
