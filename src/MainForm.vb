@@ -517,7 +517,7 @@ Public Class MainForm
         Catch ex As Exception
             ' Clearing the box stops the timer from calling this again, so the failure message
             ' appears once instead of on every tick.
-            cbJoystickActive.Checked = 0
+            cbJoystickActive.Checked = False
             MsgBox("Joystick Failure")
         End Try
 
@@ -874,8 +874,8 @@ Public Class MainForm
                 updateRequired = True
             End If
 
-            If Not dataOutput(2 * channelNumber - 1 + 1) = ppmOutput Mod 128 Then
-                dataOutput(2 * channelNumber - 1 + 1) = ppmOutput Mod 128
+            If Not dataOutput(2 * channelNumber) = ppmOutput Mod 128 Then
+                dataOutput(2 * channelNumber) = ppmOutput Mod 128
                 updateRequired = True
             End If
 
@@ -887,7 +887,7 @@ Public Class MainForm
             End If
 
             current_string = current_string & " " & hexString(dataOutput(2 * channelNumber - 1))
-            current_string = current_string & " " & hexString(dataOutput(2 * channelNumber - 1 + 1))
+            current_string = current_string & " " & hexString(dataOutput(2 * channelNumber))
 
         Next channelNumber
 
@@ -929,11 +929,9 @@ Public Class MainForm
     ''' value.
     ''' </summary>
     Private Sub tbCycleTime_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbCycleTime.TextChanged
-        Dim checkText As String
         Dim checknumbervalue As Integer
-        checkText = CType(sender, System.Windows.Forms.TextBox).Text
         Try
-            checknumbervalue = CType(checkText, Integer)
+            checknumbervalue = CType(CType(sender, System.Windows.Forms.TextBox).Text, Integer)
             If checknumbervalue < 10 Then
                 CType(sender, System.Windows.Forms.TextBox).Text = 10
             End If

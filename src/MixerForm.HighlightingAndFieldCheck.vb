@@ -238,13 +238,12 @@ Partial Public Class MixerForm
     ''' new numeric box needs adding to this Handles list.
     ''' </summary>
     Private Sub tbSensResetPosDestPos_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles tbSensX.TextChanged, tbSensY.TextChanged, tbSensZ.TextChanged, tbSensRx.TextChanged, tbSensRy.TextChanged, tbSensRz.TextChanged, tbSensE1.TextChanged, tbSensE2.TextChanged, tbResetPosX.TextChanged, tbResetPosY.TextChanged, tbResetPosZ.TextChanged, tbResetPosRx.TextChanged, tbResetPosRy.TextChanged, tbResetPosRz.TextChanged, tbResetPosE1.TextChanged, tbResetPosE2.TextChanged, tbDestPosX.TextChanged, tbDestPosY.TextChanged, tbDestPosZ.TextChanged, tbDestPosRx.TextChanged, tbDestPosRy.TextChanged, tbDestPosRz.TextChanged, tbDestPosE1.TextChanged, tbDestPosE2.TextChanged
-        Dim s As String = CType(sender, System.Windows.Forms.TextBox).Text
         Try
             ' With Option Strict Off, the string goes through Visual Basic's numeric conversion.
             ' Decimal text is rounded, so "0.4" becomes 0 and is replaced. Text that is empty,
             ' non-numeric or out of Integer range throws and is handled by the Catch below.
-            Dim b As Integer = CType(s, Integer)
-            If b < 1 Then
+            Dim value As Integer = CType(CType(sender, System.Windows.Forms.TextBox).Text, Integer)
+            If value < 1 Then
                 ' Assigning Text raises TextChanged again on the same box. The re-entry reads
                 ' "10", which converts to 10 and passes the check, so the recursion stops after
                 ' one level. The value 10 must stay at least 1, or the handler would keep
